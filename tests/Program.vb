@@ -1,0 +1,48 @@
+' Helpers of the tests: a fresh database from the shipped schema, and answers to the program's
+' message boxes, which a timer on the test's own thread reads and closes so that no test hangs.
+Friend Class Program
+    Implements IDisposable
+
+    Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly answers As New Queue(Of DialogResult)
+    Private WithEvents ticker As New Timer With {.Interval = 20}
+
+    ' Starts on the seeded database, with the log in screen shown as the program starts it.
+    Public Sub New(ParamArray answerList As DialogResult())
+        Using admin As New Npgsql.NpgsqlConnection("Host=" & If(Environment.GetEnvironmentVariable("PGHOST"), "127.0.0.1") & ";Port=" & If(Environment.GetEnvironmentVariable("PGPORT"), "5432") & ";Username=" & If(Environment.GetEnvironmentVariable("PGUSER"), "postgres") & ";Database=first_database")
+            admin.Open()
+            Using command As New Npgsql.NpgsqlCommand("DROP SCHEMA public CASCADE; CREATE SCHEMA public; " & IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "first_database.sql")), admin)
+                command.ExecuteNonQuery()
+            End Using
+        End Using
+        For Each answer In answerList
+            answers.Enqueue(answer)
+        Next
+        For Each form In Application.OpenForms.Cast(Of Form).ToList()
+            form.Dispose()
+        Next
+        MyProject.Forms.log_in_screen.Show()
+        ticker.Start()
+    End Sub
+
+    ' Fills the log in screen and presses its button.
+    Public Sub LogIn(name As String, password As String)
+        MyProject.Forms.log_in_screen.username_txt.Text = name
+        MyProject.Forms.log_in_screen.password_txt.Text = password
+        MyProject.Forms.log_in_screen.log_in_btn.PerformClick()
+    End Sub
+
+    Private Sub ticker_Tick(sender As Object, e As EventArgs) Handles ticker.Tick
+        For Each form In Application.OpenForms.Cast(Of Form).ToList()
+            Dim text = form.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If text IsNot Nothing AndAlso form.Visible Then
+                Messages.Add(text.GetValue(form))
+                form.DialogResult = If(answers.Count > 0, answers.Dequeue(), DialogResult.OK)
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ticker.Dispose()
+    End Sub
+End Class
