@@ -13,7 +13,7 @@ Module global_variables
     ''' </summary>
     Public Function refresh_machine_orders(title, sql)
         If refresh_machines = True Then
-            dbConnect(title, sql)
+            dbConnect(sql, title)
         End If
 
         Return da

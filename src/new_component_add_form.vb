@@ -21,7 +21,7 @@ Public Class new_component_add_form
         recordCount = 0
         con.Close()
         Me.Hide()
-        My.Forms.new_order_add_form.Refresh()
+        new_order_add_form.new_order_window_Load(New Object, New EventArgs())
     End Sub
 
     Private Sub Back_btn_Click(sender As Object, e As EventArgs) Handles Back_btn.Click

@@ -32,6 +32,7 @@ Public Class new_customer_add_form
         recordCount = 0 'set record count back to 0
         con.Close() 'close connection
         Me.Hide()
+        new_order_add_form.new_order_window_Load(New Object, New EventArgs())
 
     End Sub
 

@@ -3,7 +3,7 @@ Public Class new_order_add_form
     Private Customer As String
     Private order_index As Integer
 
-    Private Sub new_order_window_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Public Sub new_order_window_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         dbConnect("SELECT Component_ID, Cost, Component_Name FROM Component_Table", "component_table") ' Selects a record about all the pieces of hardware from the database
 
         recordCount = ds.Tables("component_table").Rows.Count ' Calculates how many records there are about the different kinds of components available
@@ -24,6 +24,8 @@ Public Class new_order_add_form
 
         xCounter = 0
         recordCount = ds.Tables("customer_table").Rows.Count() ' Calculates how many customer names there are in total
+        customer_cmb.Items.Clear() ' Clears the customers listed before, so a reload does not list them twice
+        customer_cmb.Text = "Select a customer" ' and no customer stays chosen without its place in the list
 
         While xCounter <> recordCount
             customer_cmb.Items.Add(ds.Tables("customer_table").Rows(xCounter)(0)) ' Add each customer record into the combobox

@@ -28,6 +28,8 @@ Module open_database
         con.ConnectionString = dbProvider & dbSource
         con.Open()
         da = New OleDbDataAdapter(sql, con)
+        ' Each fill starts from no table of this title, so it holds only this query's rows and columns.
+        If ds.Tables.Contains(title) Then ds.Tables.Remove(title)
         da.Fill(ds, title)
         con.Close()
         Return ds
@@ -93,6 +95,7 @@ Module open_database
         Dim time_delta As New ArrayList
         Dim time_needed As New ArrayList
         Dim deadline As New ArrayList
+        Dim test_passed As New ArrayList
         Dim current_deadline_arraylist As Date
 
         'Assign values to the order_sort_arraylist
@@ -107,6 +110,7 @@ Module open_database
             ' plus three hours. For example, 120 s × (50 - 20) = 3600 s, which gives 1 + 3 = 4 h.
             time_needed.Add((((ds.Tables("Order_Time_Due_Table").Rows(xCounter)(2)) * ((ds.Tables("Order_Time_Due_Table").Rows(xCounter)(3)) - (ds.Tables("Order_Time_Due_Table").Rows(xCounter)(4)))) / 60 / 60) + 3)
             deadline.Add(current_deadline_arraylist)
+            test_passed.Add(ds.Tables("Order_Time_Due_Table").Rows(xCounter)(6))
             xCounter = xCounter + 1
         Loop
 
@@ -120,7 +124,7 @@ Module open_database
                 If time_sort_array(xCounter) = deadline(current_counter) Then
                     deadline_array(xCounter, 0) = order_sort_arraylist(current_counter)
                     deadline_array(xCounter, 1) = time_delta(current_counter)
-                    If ds.Tables("Order_Time_Due_Table").Rows(xCounter)(6) = False Then 'if test not passed
+                    If test_passed(current_counter) = False Then 'if test not passed
                         ' An untested order gets two extra hours, and /16 turns hours into days.
                         ' For example, (4 + 2) / 16 = 0.375.
                         deadline_array(xCounter, 2) = ((time_needed(current_counter)) + 2) / 16
@@ -131,6 +135,7 @@ Module open_database
                     time_delta.removeAt(current_counter)
                     time_needed.removeAt(current_counter)
                     deadline.removeAt(current_counter)
+                    test_passed.removeAt(current_counter)
                     ' Pushing the counter to Count ends the For loop after a removal, so the
                     ' shifted lists are not indexed again.
                     current_counter = order_sort_arraylist.count 'IMPORTANT TO KEEP WITH LEN OF THE ARRAYS

@@ -23,7 +23,7 @@ Public Class update_order_form
     End Sub
 
     Private Sub set_btn_Click(sender As Object, e As EventArgs) Handles set_btn.Click
-        If new_deadline_picker.Value > Date.Today Then
+        If new_deadline_picker.Value.Date > Date.Today Then
             dbConnect("UPDATE Order_Table SET Deadline = '" & Format(new_deadline_picker.Value, "dd/MM/yyyy") & "' WHERE Order_ID = " & update_order_lstview.Items(0).SubItems(0).Text, "new_deadline") 'Udpates the deadline into the Order_Table in the databse
             set_btn.Visible = False
             new_deadline_picker.Visible = False

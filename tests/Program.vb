@@ -3,6 +3,7 @@
 Friend Class Program
     Implements IDisposable
 
+    Public ReadOnly Forms As MyProject.MyForms = MyProject.Forms
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly answers As New Queue(Of DialogResult)
     Private WithEvents ticker As New Timer With {.Interval = 20}
@@ -21,16 +22,27 @@ Friend Class Program
         For Each form In Application.OpenForms.Cast(Of Form).ToList()
             form.Dispose()
         Next
-        MyProject.Forms.log_in_screen.Show()
+        Forms.log_in_screen.Show()
         ticker.Start()
     End Sub
 
     ' Fills the log in screen and presses its button.
     Public Sub LogIn(name As String, password As String)
-        MyProject.Forms.log_in_screen.username_txt.Text = name
-        MyProject.Forms.log_in_screen.password_txt.Text = password
-        MyProject.Forms.log_in_screen.log_in_btn.PerformClick()
+        Forms.log_in_screen.username_txt.Text = name
+        Forms.log_in_screen.password_txt.Text = password
+        Forms.log_in_screen.log_in_btn.PerformClick()
     End Sub
+
+    ' Selects a row of a list as a click does.
+    Public Sub Pick(list As ListView, index As Integer)
+        list.Items(index).Selected = True
+        list.FocusedItem = list.Items(index)
+    End Sub
+
+    ' The texts of a list's rows, one string a row with its columns joined by |.
+    Public Function Rows(list As ListView) As String()
+        Return list.Items.Cast(Of ListViewItem).Select(Function(item) String.Join("|", item.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(cell) cell.Text))).ToArray()
+    End Function
 
     Private Sub ticker_Tick(sender As Object, e As EventArgs) Handles ticker.Tick
         For Each form In Application.OpenForms.Cast(Of Form).ToList()
