@@ -36,9 +36,10 @@ Public Class machine_order_set_form
             MsgBox("You must select a component")
         Else
             dbConnect("UPDATE Machine_Table SET Order_ID = " & machine_order_change_lstview.FocusedItem.SubItems.Item(0).Text & ", " &
-                  "Number_To_Do = " & produce_box.Text & " WHERE Machine_ID = " & Me.Text(Len(Me.Text) - 1), "Update_Machine_Details")
+                  "Number_To_Do = " & produce_box.Text & " WHERE Machine_ID = " & Replace(Me.Text, "Machine ", ""), "Update_Machine_Details")
             con.Close()
             Me.Hide()
+            machine_window.machine_window_Load(New Object, New EventArgs)
             machine_window.Show()
         End If
     End Sub

@@ -57,13 +57,13 @@ INSERT INTO Component_Table VALUES
     ('ISO7089-10-200HV', 'Washer 10mm', 0.05, 30);
 
 INSERT INTO Order_Table VALUES
-    (1, 0, CURRENT_DATE + 2, 'ISO4017-M8X40-A2', 500, TRUE, 100, '20%', 'None'),
+    (1, 0, CURRENT_DATE + 6, 'ISO4017-M8X40-A2', 6000, TRUE, 1000, '17%', 'None'),
     (2, 1, CURRENT_DATE + 30, 'DIN912-M6X25-129', 200, TRUE, 50, '25%', 'Rush if possible'),
     (3, 2, CURRENT_DATE + 60, 'ISO4032-M10-8-ZN', 100, FALSE, 0, '0%', 'None'),
     (4, 1, CURRENT_DATE + 10, 'ISO7089-10-200HV', 50, TRUE, 50, '100%', 'Delivered');
 
 INSERT INTO Machine_Rows (Machine_ID, Order_ID, Number_To_Do) VALUES
-    (1, 1, 200), (2, 2, 150), (3, 1, 200), (4, 0, 0), (5, 0, 0),
+    (1, 1, 2500), (2, 2, 150), (3, 1, 2500), (4, 0, 0), (5, 0, 0),
     (6, 0, 0), (7, 0, 0), (8, 0, 0), (9, 0, 0), (10, 0, 0);
 
 INSERT INTO Login_Table VALUES

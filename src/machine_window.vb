@@ -113,6 +113,6 @@ Public Class machine_window
         ' the list was filled in row order.
         machine_order_set_form.order_being_processed_lbl.Text = "ID " & machine_details.Items(n).SubItems(1).Text
         machine_order_set_form.number_left_to_make_on_machine.Text = ds.Tables("machine_details").Rows(n).Item(2)
-        machine_order_set_form.Text = "Machine " & machine_details.Items(n).SubItems(1).Text
+        machine_order_set_form.Text = "Machine " & machine_details.Items(n).SubItems(0).Text
     End Sub
 End Class

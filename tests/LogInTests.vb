@@ -2,7 +2,7 @@ Public Class LogInTests
 
     <Fact>
     Public Sub Guest_logs_out_and_manager_gets_a_fresh_main_window()
-        Using program As New Program(DialogResult.Yes)
+        Using program As New Program(DialogResult.No, DialogResult.Yes)
             program.LogIn("guest", "guest")
             Assert.Equal("Guest", access_level)
             Assert.False(program.Forms.log_in_screen.Visible)
@@ -11,6 +11,9 @@ Public Class LogInTests
             Assert.True(program.Forms.main_window.check_order_progress.Visible)
 
             program.Forms.main_window.log_out_btn.PerformClick()
+            Assert.True(program.Forms.main_window.Visible)
+            Assert.False(program.Forms.log_in_screen.Visible)
+            program.Forms.main_window.log_out_btn.PerformClick()
             Assert.True(program.Forms.log_in_screen.Visible)
             program.LogIn("manager", "manager")
 
@@ -18,11 +21,11 @@ Public Class LogInTests
             Assert.True(program.Forms.main_window.new_order_btn.Visible)
             Assert.True(program.Forms.main_window.organise_machines_btn.Visible)
             Dim day = Function(days As Integer) CStr(Date.Today.AddDays(days))
-            Assert.Equal({"1|Harlow Precision Ltd|" & day(2) & "|ISO4017-M8X40-A2|Hex bolt M8x40|500|True|100|20%|None",
+            Assert.Equal({"1|Harlow Precision Ltd|" & day(6) & "|ISO4017-M8X40-A2|Hex bolt M8x40|6000|True|1000|17%|None",
                           "2|Fenwick Marine|" & day(30) & "|DIN912-M6X25-129|Socket cap screw M6x25|200|True|50|25%|Rush if possible",
                           "3|Birch Agricultural|" & day(60) & "|ISO4032-M10-8-ZN|Hex nut M10|100|False|0|0%|None",
                           "4|Fenwick Marine|" & day(10) & "|ISO7089-10-200HV|Washer 10mm|50|True|50|100%|Delivered"}, program.Rows(program.Forms.main_window.order_table))
-            Assert.Equal({"Are you sure you want to log out?"}, program.Messages)
+            Assert.Equal({"Are you sure you want to log out?", "Are you sure you want to log out?"}, program.Messages)
         End Using
     End Sub
 

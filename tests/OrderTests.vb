@@ -162,8 +162,8 @@ Public Class OrderTests
     Public Sub Work_left_on_an_order_counts_its_own_test_result()
         Using program As New Program()
             check_order_deadline_urgency(False)
-            ' Order 1 passed its test: 90 s for each of 400 pieces, plus 3 hours, over 16 hours a day.
-            Assert.Equal({"1", "0.8125"}, {deadline_array(0, 0).ToString(), CDbl(deadline_array(0, 2)).ToString(Globalization.CultureInfo.InvariantCulture)})
+            ' Order 1 passed its test: 90 s for each of 5000 pieces, plus 3 hours, over 16 hours a day.
+            Assert.Equal({"1", "8"}, {deadline_array(0, 0).ToString(), CDbl(deadline_array(0, 2)).ToString(Globalization.CultureInfo.InvariantCulture)})
             ' Order 3 is untested, so it gets two hours more: 45 s for each of 100 pieces, plus 5 hours.
             Assert.Equal({"3", "0.390625"}, {deadline_array(2, 0).ToString(), CDbl(deadline_array(2, 2)).ToString(Globalization.CultureInfo.InvariantCulture)})
         End Using

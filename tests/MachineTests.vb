@@ -1,0 +1,134 @@
+Public Class MachineTests
+
+    ' The ten machine buttons' captions, one line each.
+    Private Shared Function Captions(window As machine_window) As String()
+        Return {window.Machine1, window.Machine2, window.Machine3, window.Machine4, window.Machine5, window.Machine6, window.Machine7,
+                window.Machine8, window.Machine9, window.Machine10}.Select(Function(button) button.Text.Replace(vbNewLine, " ")).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub Machine_window_shows_each_machines_order_and_back_hides_it()
+        Using program As New Program()
+            program.LogIn("manager", "manager")
+            program.Forms.main_window.organise_machines_btn.PerformClick()
+            Assert.Equal({"Machine 1 Order 1", "Machine 2 Order 2", "Machine 3 Order 1", "Machine 4 Order 0", "Machine 5 Order 0", "Machine 6 Order 0",
+                          "Machine 7 Order 0", "Machine 8 Order 0", "Machine 9 Order 0", "Machine 10 Order 0"}, Captions(program.Forms.machine_window))
+            program.Forms.machine_window.machine_back_button.PerformClick()
+            Assert.False(program.Forms.machine_window.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Change_sets_the_chosen_machines_order_and_number()
+        Using program As New Program()
+            program.LogIn("manager", "manager")
+            program.Forms.main_window.organise_machines_btn.PerformClick()
+            Dim window = program.Forms.machine_window
+            window.Machine2.PerformClick()
+            Dim form = program.Forms.machine_order_set_form
+            Assert.Equal({"Machine 2", "ID 2", "150"}, {form.Text, form.order_being_processed_lbl.Text, form.number_left_to_make_on_machine.Text})
+            form.change_machine_order_btn.PerformClick()
+            Assert.Equal({"1|Harlow Precision Ltd|ISO4017-M8X40-A2|Hex bolt M8x40|5000", "2|Fenwick Marine|DIN912-M6X25-129|Socket cap screw M6x25|150",
+                          "3|Birch Agricultural|ISO4032-M10-8-ZN|Hex nut M10|100", "4|Fenwick Marine|ISO7089-10-200HV|Washer 10mm|0"}, program.Rows(form.machine_order_change_lstview))
+            form.produce_box.Text = "forty"
+            form.change_btn.PerformClick()
+            form.produce_box.Text = "40"
+            form.change_btn.PerformClick()
+
+            For Each change In {(window.Machine4, 2), (window.Machine10, 1)}
+                change.Item1.PerformClick()
+                program.Pick(form.machine_order_change_lstview, change.Item2)
+                form.change_btn.PerformClick()
+            Next
+            Assert.Equal({"Machine 1 Order 1", "Machine 2 Order 2", "Machine 3 Order 1", "Machine 4 Order 3", "Machine 5 Order 0", "Machine 6 Order 0",
+                          "Machine 7 Order 0", "Machine 8 Order 0", "Machine 9 Order 0", "Machine 10 Order 2"}, Captions(window))
+            window.Machine10.PerformClick()
+            Assert.Equal({"Machine 10", "ID 2", "40"}, {form.Text, form.order_being_processed_lbl.Text, form.number_left_to_make_on_machine.Text})
+            Assert.Equal({"The quantity to be produced you've entered is not a number.", "You must select a component"}, program.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Auto_organise_gives_orders_to_unused_and_overdue_machines()
+        Using program As New Program()
+            program.LogIn("manager", "manager")
+            program.Forms.main_window.organise_machines_btn.PerformClick()
+            program.Forms.machine_window.Auto_organise.PerformClick()
+            Dim form = program.Forms.auto_organise_form
+            form.both_btn.PerformClick()
+            form.reuse_unused_machine.PerformClick()
+            form.resort_for_overdue_orders.PerformClick()
+            form.back_btn.PerformClick()
+            ' Unused machines take order 3, the first one on no machine; then the overdue order 1 takes a
+            ' share of 2 working days at 16 hours and 90 s a piece on each candidate until its 5000 are given.
+            Assert.Equal({"1|1|1280", "2|2|150", "3|1|1280", "4|1|1280", "5|3|100", "6|3|100", "7|3|100", "8|3|100", "9|3|100", "10|3|100"},
+                         ds.Tables("machine_details").Rows.Cast(Of DataRow).Select(Function(row) String.Join("|", row.ItemArray)))
+            Assert.Equal("Machine 5 Order 3", Captions(program.Forms.machine_window)(4))
+            Assert.Equal({"There are no unused machines."}, program.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Auto_organise_says_when_no_order_is_behind()
+        Using program As New Program(DialogResult.Yes)
+            program.LogIn("manager", "manager")
+            program.Pick(program.Forms.main_window.order_table, 0)
+            program.Forms.main_window.cancel_order_btn.PerformClick()
+            program.Forms.main_window.organise_machines_btn.PerformClick()
+            program.Forms.machine_window.Auto_organise.PerformClick()
+            program.Forms.auto_organise_form.resort_for_overdue_orders.PerformClick()
+            Assert.Equal({"Are you sure you want to cancel this order?",
+                          "There are no orders behind schedule. If you want to make a manual modification, you may do so by clicking on the specific machine."}, program.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Operator_entries_lower_the_machine_and_raise_the_order()
+        Using program As New Program(DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.No, DialogResult.Yes)
+            program.LogIn("operator", "operator")
+            Dim form = program.Forms.operator_form
+            form.load_machine_data_btn.PerformClick()
+            form.machine_cmb.Text = "1"
+            form.load_machine_data_btn.PerformClick()
+            Assert.Equal({"1", "2500"}, {form.order_lbl.Text, form.number_to_make_lbl.Text})
+            form.submit_btn.PerformClick()
+            form.number_made_txt.Text = "ten"
+            form.submit_btn.PerformClick()
+            For Each entry In {("1", "500"), ("3", "300")}
+                form.machine_cmb.Text = entry.Item1
+                form.load_machine_data_btn.PerformClick()
+                form.number_made_txt.Text = entry.Item2
+                form.submit_btn.PerformClick()
+            Next
+            form.machine_cmb.Text = "3"
+            form.load_machine_data_btn.PerformClick()
+            Assert.Equal({"1", "2200"}, {form.order_lbl.Text, form.number_to_make_lbl.Text})
+
+            form.log_out_btn.PerformClick()
+            Assert.True(form.Visible)
+            form.log_out_btn.PerformClick()
+            Assert.False(form.Visible)
+            program.LogIn("manager", "manager")
+            Assert.EndsWith("|6000|True|1800|30%|None", program.Rows(program.Forms.main_window.order_table)(0))
+            Assert.Equal({"Please select the machine.", "You must enter the number that has been produced.", "Letters are not numbers. The quantity must be expressed numerically.",
+                          "Done first", "Done first", "Are you sure you want to log out?", "Are you sure you want to log out?"}, program.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Operator_over_production_warns_and_keeps_the_percentage()
+        Using program As New Program(DialogResult.OK, DialogResult.Yes)
+            program.LogIn("operator", "operator")
+            program.Forms.operator_form.machine_cmb.Text = "2"
+            program.Forms.operator_form.load_machine_data_btn.PerformClick()
+            program.Forms.operator_form.number_made_txt.Text = "200"
+            program.Forms.operator_form.submit_btn.PerformClick()
+            program.Forms.operator_form.load_machine_data_btn.PerformClick()
+            Assert.Equal("150", program.Forms.operator_form.number_to_make_lbl.Text)
+            program.Forms.operator_form.log_out_btn.PerformClick()
+            program.LogIn("manager", "manager")
+            Assert.Equal({"Contact your manager. Too many components have been made.", "Are you sure you want to log out?"}, program.Messages)
+            Assert.EndsWith("|200|True|250|25%|Rush if possible", program.Rows(program.Forms.main_window.order_table)(1))
+        End Using
+    End Sub
+End Class
