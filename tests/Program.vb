@@ -10,12 +10,12 @@ Friend Class Program
 
     ' Starts on the seeded database, with the log in screen shown as the program starts it.
     Public Sub New(ParamArray answerList As DialogResult())
-        Using admin As New Npgsql.NpgsqlConnection("Host=" & If(Environment.GetEnvironmentVariable("PGHOST"), "127.0.0.1") & ";Port=" & If(Environment.GetEnvironmentVariable("PGPORT"), "5432") & ";Username=" & If(Environment.GetEnvironmentVariable("PGUSER"), "postgres") & ";Database=first_database")
-            admin.Open()
-            Using command As New Npgsql.NpgsqlCommand("DROP SCHEMA public CASCADE; CREATE SCHEMA public; " & IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "first_database.sql")), admin)
-                command.ExecuteNonQuery()
-            End Using
+        con.ConnectionString = dbProvider & dbSource
+        con.Open()
+        Using command As New Npgsql.NpgsqlCommand("DROP SCHEMA public CASCADE; CREATE SCHEMA public; " & IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "first_database.sql")), con.connection)
+            command.ExecuteNonQuery()
         End Using
+        con.Close()
         For Each answer In answerList
             answers.Enqueue(answer)
         Next
