@@ -38,7 +38,9 @@ Public Class auto_organise_form
 
                 ' Skips deadline_array entries whose order is already on a busy machine. On a
                 ' match, y restarts at 0 so the next candidate is checked against every busy row.
-                Do While y < ds.Tables("being_processed_order_IDs").Rows.Count
+                ' A blank deadline_array entry is its end: every unfinished order is already on a
+                ' machine, so the remaining unused machines get none.
+                Do While y < ds.Tables("being_processed_order_IDs").Rows.Count And deadline_array(x, 0).ToString <> ""
                     If deadline_array(x, 0) = ds.Tables("being_processed_order_IDs").Rows(y).Item(0) Then
                         x += 1
                         y = 0
@@ -46,6 +48,10 @@ Public Class auto_organise_form
                         y += 1
                     End If
                 Loop
+                If deadline_array(x, 0).ToString = "" Then
+                    MsgBox("There are no orders waiting for a machine.")
+                    Exit Sub
+                End If
                 Dim y_sql_statement As String
                 z = 0
                 ' Finds the Order_Time_Due_Table row for the chosen order. The amount set is

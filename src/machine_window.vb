@@ -108,6 +108,8 @@ Public Class machine_window
     End Sub
     'this function only exists to reduce code duplication
     Public Sub machine_order_change_form_load(n)
+        ' The main window's reload empties every table of ds, so the machine rows are read again.
+        refresh_machine_orders("machine_details", "SELECT * FROM Machine_Table")
         machine_order_set_form.Show()
         ' n is the zero-based row, so Machine 1 passes 0. Rows(n) in ds matches Items(n) because
         ' the list was filled in row order.

@@ -49,6 +49,51 @@ Public Class MachineTests
     End Sub
 
     <Fact>
+    Public Sub Machine_button_reads_its_row_again_after_the_main_window_reloads()
+        Using program As New Program()
+            program.LogIn("manager", "manager")
+            program.Forms.main_window.organise_machines_btn.PerformClick()
+            program.Forms.machine_window.machine_back_button.PerformClick()
+            program.Forms.main_window.new_order_btn.PerformClick()
+            program.Forms.new_order_add_form.back_btn.PerformClick()
+            program.Forms.main_window.organise_machines_btn.PerformClick()
+            program.Forms.machine_window.Machine1.PerformClick()
+            Dim form = program.Forms.machine_order_set_form
+            Assert.Equal({"Machine 1", "ID 1", "2500"}, {form.Text, form.order_being_processed_lbl.Text, form.number_left_to_make_on_machine.Text})
+            form.change_machine_order_btn.PerformClick()
+            program.Pick(form.machine_order_change_lstview, 2)
+            form.produce_box.Text = "100"
+            form.change_btn.PerformClick()
+            Assert.Equal("Machine 1 Order 3", Captions(program.Forms.machine_window)(0))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Unused_machines_get_no_order_when_every_order_is_on_a_machine()
+        Using program As New Program()
+            program.LogIn("manager", "manager")
+            program.Forms.main_window.organise_machines_btn.PerformClick()
+            program.Forms.machine_window.Machine4.PerformClick()
+            Dim form = program.Forms.machine_order_set_form
+            form.change_machine_order_btn.PerformClick()
+            program.Pick(form.machine_order_change_lstview, 2)
+            form.produce_box.Text = "100"
+            form.change_btn.PerformClick()
+            Dim machines = Function() ds.Tables("machine_details").Rows.Cast(Of DataRow).Select(Function(row) String.Join("|", row.ItemArray)).ToArray()
+            program.Forms.machine_window.Auto_organise.PerformClick()
+            program.Forms.auto_organise_form.reuse_unused_machine.PerformClick()
+            program.Forms.auto_organise_form.back_btn.PerformClick()
+            Assert.Equal({"1|1|2500", "2|2|150", "3|1|2500", "4|3|100", "5|0|0", "6|0|0", "7|0|0", "8|0|0", "9|0|0", "10|0|0"}, machines())
+            program.Forms.machine_window.Auto_organise.PerformClick()
+            program.Forms.auto_organise_form.both_btn.PerformClick()
+            program.Forms.auto_organise_form.back_btn.PerformClick()
+            ' Check for both goes on to reallocate the overdue order 1, in shares of 1280, onto machine 5.
+            Assert.Equal({"1|1|1280", "2|2|150", "3|1|1280", "4|3|100", "5|1|1280", "6|0|0", "7|0|0", "8|0|0", "9|0|0", "10|0|0"}, machines())
+            Assert.Equal({"There are no orders waiting for a machine.", "There are no orders waiting for a machine."}, program.Messages)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Auto_organise_gives_orders_to_unused_and_overdue_machines()
         Using program As New Program()
             program.LogIn("manager", "manager")
