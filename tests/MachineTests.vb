@@ -6,6 +6,11 @@ Public Class MachineTests
                 window.Machine8, window.Machine9, window.Machine10}.Select(Function(button) button.Text.Replace(vbNewLine, " ")).ToArray()
     End Function
 
+    ' The machine window's rows of Machine_Table, one line each with its columns joined by |.
+    Private Shared Function MachineRows() As String()
+        Return ds.Tables("machine_details").Rows.Cast(Of DataRow).Select(Function(row) String.Join("|", row.ItemArray)).ToArray()
+    End Function
+
     <Fact>
     Public Sub Machine_window_shows_each_machines_order_and_back_hides_it()
         Using program As New Program()
@@ -79,16 +84,15 @@ Public Class MachineTests
             program.Pick(form.machine_order_change_lstview, 2)
             form.produce_box.Text = "100"
             form.change_btn.PerformClick()
-            Dim machines = Function() ds.Tables("machine_details").Rows.Cast(Of DataRow).Select(Function(row) String.Join("|", row.ItemArray)).ToArray()
             program.Forms.machine_window.Auto_organise.PerformClick()
             program.Forms.auto_organise_form.reuse_unused_machine.PerformClick()
             program.Forms.auto_organise_form.back_btn.PerformClick()
-            Assert.Equal({"1|1|2500", "2|2|150", "3|1|2500", "4|3|100", "5|0|0", "6|0|0", "7|0|0", "8|0|0", "9|0|0", "10|0|0"}, machines())
+            Assert.Equal({"1|1|2500", "2|2|150", "3|1|2500", "4|3|100", "5|0|0", "6|0|0", "7|0|0", "8|0|0", "9|0|0", "10|0|0"}, MachineRows())
             program.Forms.machine_window.Auto_organise.PerformClick()
             program.Forms.auto_organise_form.both_btn.PerformClick()
             program.Forms.auto_organise_form.back_btn.PerformClick()
             ' Check for both goes on to reallocate the overdue order 1, in shares of 1280, onto machine 5.
-            Assert.Equal({"1|1|1280", "2|2|150", "3|1|1280", "4|3|100", "5|1|1280", "6|0|0", "7|0|0", "8|0|0", "9|0|0", "10|0|0"}, machines())
+            Assert.Equal({"1|1|1280", "2|2|150", "3|1|1280", "4|3|100", "5|1|1280", "6|0|0", "7|0|0", "8|0|0", "9|0|0", "10|0|0"}, MachineRows())
             Assert.Equal({"There are no orders waiting for a machine.", "There are no orders waiting for a machine."}, program.Messages)
         End Using
     End Sub
@@ -106,8 +110,7 @@ Public Class MachineTests
             form.back_btn.PerformClick()
             ' Unused machines take order 3, the first one on no machine; then the overdue order 1 takes a
             ' share of 2 working days at 16 hours and 90 s a piece on each candidate until its 5000 are given.
-            Assert.Equal({"1|1|1280", "2|2|150", "3|1|1280", "4|1|1280", "5|3|100", "6|3|100", "7|3|100", "8|3|100", "9|3|100", "10|3|100"},
-                         ds.Tables("machine_details").Rows.Cast(Of DataRow).Select(Function(row) String.Join("|", row.ItemArray)))
+            Assert.Equal({"1|1|1280", "2|2|150", "3|1|1280", "4|1|1280", "5|3|100", "6|3|100", "7|3|100", "8|3|100", "9|3|100", "10|3|100"}, MachineRows())
             Assert.Equal("Machine 5 Order 3", Captions(program.Forms.machine_window)(4))
             Assert.Equal({"There are no unused machines."}, program.Messages)
         End Using
