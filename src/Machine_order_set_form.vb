@@ -35,8 +35,8 @@ Public Class machine_order_set_form
         ElseIf machine_order_change_lstview.SelectedItems.Count = 0 Then
             MsgBox("You must select a component")
         Else
-            dbConnect("UPDATE Machine_Table SET Order_ID = " & machine_order_change_lstview.FocusedItem.SubItems.Item(0).Text & ", " &
-                  "Number_To_Do = " & produce_box.Text & " WHERE Machine_ID = " & Replace(Me.Text, "Machine ", ""), "Update_Machine_Details")
+            dbConnect("UPDATE Machine_Table SET Order_ID = " & machine_order_change_lstview.SelectedItems(0).SubItems.Item(0).Text & ", " &
+                  "Number_To_Do = " & CInt(produce_box.Text) & " WHERE Machine_ID = " & Replace(Me.Text, "Machine ", ""), "Update_Machine_Details")
             con.Close()
             Me.Hide()
             machine_window.machine_window_Load(New Object, New EventArgs)

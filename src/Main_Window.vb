@@ -119,8 +119,8 @@ Public Class main_window
         If order_table.SelectedItems.Count = 1 Then
             ' x and x_pos are set before update_order_form is shown, since they hold the chosen
             ' order's ID and list position.
-            x = order_table.FocusedItem.Text
-            x_pos = order_table.FocusedItem.Index
+            x = order_table.SelectedItems(0).Text
+            x_pos = order_table.SelectedItems(0).Index
             update_order_form.Show()
         Else
             MsgBox("Select an order to proceed")
@@ -154,7 +154,7 @@ Public Class main_window
             ' A value of 0 stands for "no selection", and the x > 0 test below treats it that way.
             x = 0
         Else
-            x = order_table.FocusedItem.Text
+            x = order_table.SelectedItems(0).Text
         End If
         'the program will only remove an order if the user selects an order
         If x > 0 Then

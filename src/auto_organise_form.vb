@@ -61,6 +61,9 @@ Public Class auto_organise_form
                 Loop
                 y_sql_statement = "UPDATE Machine_Table SET Order_ID = " & deadline_array(x, 0) & ", Number_To_Do = " & ds.Tables("Order_Time_Due_Table").Rows(z).Item(3) - (ds.Tables("Order_Time_Due_Table").Rows(z).Item(4)) & " WHERE Machine_ID = " & ds.Tables("unused_machines").Rows(xCounter).Item(0)
                 dbConnect(y_sql_statement, "updated_machine_table")
+                ' The next unused machine looks for the next order, checked again against every busy row.
+                x += 1
+                y = 0
                 xCounter += 1
             End While
         End If
@@ -72,6 +75,9 @@ Public Class auto_organise_form
             Exit Sub
         End If
         For i As Integer = 0 To overdue_orders_counter - 1
+            ' The machine rows are read again, so that machines given an order since the machine
+            ' window opened, or for an earlier overdue order, count as they are now.
+            update_k_screw_this_im_mad_array()
             Dim array_to_update(0 To 4) As Object
             Dim acceptable_machines(0 To 9) As Object
             Dim acceptable_machines_counter As Integer = 0
@@ -85,10 +91,10 @@ Public Class auto_organise_form
 
             For p As Integer = 0 To ds.Tables("Order_Time_Due_Table").Rows.Count - 1
                 ' Machines on orders where deadline_array column 1 minus column 2 exceeds 10 are
-                ' also added as candidates.
+                ' also added as candidates, unless they are candidates already.
                 If Int(deadline_array(p, 1)) - Int(deadline_array(p, 2)) > 10 Then
                     For s As Integer = 0 To 9
-                        If k_screw_this_im_mad_array(s, 1) = deadline_array(p, 0) Then
+                        If k_screw_this_im_mad_array(s, 1) = deadline_array(p, 0) And Array.IndexOf(acceptable_machines, s) = -1 Then
                             acceptable_machines(acceptable_machines_counter) = s
                             acceptable_machines_counter += 1
                         End If
@@ -103,8 +109,10 @@ Public Class auto_organise_form
                     Dim y As Date
                     y = ds.Tables("Order_Time_Due_Table").Rows(k).Item(1)
                     ' Counts working days left, leaving out 2 days and keeping 5 of every 7. For
-                    ' example, 30 days gives Int(28 / 7 * 5) = 20.
+                    ' example, 30 days gives Int(28 / 7 * 5) = 20. A deadline that is past or too
+                    ' close for a whole working day still gives one.
                     array_to_update(2) = Int(((y - DateTime.Now).Days - 2) / 7 * 5)
+                    If array_to_update(2) < 1 Then array_to_update(2) = 1
                     array_to_update(3) = ds.Tables("Order_Time_Due_Table").Rows(k).Item(3) - ds.Tables("Order_Time_Due_Table").Rows(k).Item(4)
                     ' Sets the share for each machine to working days × 16 hours × 3600 s, divided
                     ' by column 2. For example, 20 × 57600 / 60 = 19200.
@@ -112,9 +120,11 @@ Public Class auto_organise_form
 
                 End If
             Next
-            ' Each candidate in turn takes up to one share, which is deducted from the remaining
-            ' amount. Once nothing remains, machines still on this order are set to 0.
+            ' Each candidate in turn takes up to one share, or what remains when that is less,
+            ' which is deducted from the remaining amount. Once nothing remains, machines still on
+            ' this order are set to 0.
             For j As Integer = 0 To acceptable_machines_counter - 1
+                If array_to_update(3) < array_to_update(4) Then array_to_update(4) = array_to_update(3)
                 If array_to_update(3) = 0 Then
                     If k_screw_this_im_mad_array(acceptable_machines(j), 1) = array_to_update(0) Then
                         dbConnect("UPDATE Machine_Table SET Number_To_Do = 0 WHERE Machine_ID = " & k_screw_this_im_mad_array(acceptable_machines(j), 0), "whatever")

@@ -17,11 +17,12 @@ Public Class new_component_add_form
                 query = "INSERT INTO Component_Table (Component_ID, Component_Name, Cost, Component_Time) VALUES ('" & component_ID.Text.Replace("'", "''") & "','" & component_name.Text.Replace("'", "''") & "','" & component_cost.Text.Replace("'", "''") & "','" & component_time.Text.Replace("'", "''") & "')"
             End If
             dbConnect(query, "new_component")
+            ' Only a saved component closes the form; after a message it stays open to be corrected.
+            recordCount = 0
+            con.Close()
+            Me.Hide()
+            new_order_add_form.new_order_window_Load(New Object, New EventArgs())
         End If
-        recordCount = 0
-        con.Close()
-        Me.Hide()
-        new_order_add_form.new_order_window_Load(New Object, New EventArgs())
     End Sub
 
     Private Sub Back_btn_Click(sender As Object, e As EventArgs) Handles Back_btn.Click

@@ -12,9 +12,10 @@ Public Class new_customer_add_form
         Else
 
             Call dbConnect("SELECT * FROM Customer_Table", "Customer_Table")
-            ' The row count becomes the new Customer_ID; with 5 rows already stored, the new
-            ' customer gets ID 5.
+            ' The new Customer_ID follows the highest one stored, so a gap left by a deleted row
+            ' is not reused; with IDs 0 to 4 stored, the new customer gets ID 5, and the first gets 0.
             recordCount = ds.Tables("Customer_Table").Rows.Count 'get number of records
+            If recordCount > 0 Then recordCount = ds.Tables("Customer_Table").Compute("Max(Customer_ID)", "") + 1
             con.Close()
             ' An empty email leaves Customer_Email out of the column list instead of storing an
             ' empty string.
@@ -27,12 +28,13 @@ Public Class new_customer_add_form
             End If
 
             Call dbConnect(SQL, "new_customer")
-        End If
 
-        recordCount = 0 'set record count back to 0
-        con.Close() 'close connection
-        Me.Hide()
-        new_order_add_form.new_order_window_Load(New Object, New EventArgs())
+            ' Only a saved customer closes the form; after a message it stays open to be corrected.
+            recordCount = 0 'set record count back to 0
+            con.Close() 'close connection
+            Me.Hide()
+            new_order_add_form.new_order_window_Load(New Object, New EventArgs())
+        End If
 
     End Sub
 

@@ -49,7 +49,7 @@ Public Class new_order_add_form
 
         If Not validates(quantity_txt.Text, "Number", -1) Then ' If the quantity entered is invalid, run the code below
             MsgBox("You must enter a quantity") ' Display error message
-        ElseIf customer_cmb.Text = "Select a customer" Then ' If the customer_cmb combobox hasnt had any selection made, run the code between the elseif and elseif
+        ElseIf customer_cmb.FindStringExact(customer_cmb.Text) = -1 Then ' If the customer_cmb combobox holds no customer's name, chosen or typed, run the code between the elseif and elseif
             MsgBox("You must select a customer") ' Display error message
         ElseIf deadline_picker.Text = "" Or deadline_picker.Value.Date = Date.Today Or deadline_picker.Value.Date < Date.Today Then ' Validation check
             MsgBox("Invalid deadline") ' Display error message
@@ -59,10 +59,13 @@ Public Class new_order_add_form
             Debug.Print(deadline_picker.Value)
             Dim deadline As String = ""
             deadline = Format(deadline_picker.Value, "dd/MM/yyyy")
-            Dim index As Integer = Order_Component_lst.FocusedItem.Index
-            Dim componentID As String = Order_Component_lst.FocusedItem.SubItems(0).Text
+            Dim index As Integer = Order_Component_lst.SelectedItems(0).Index
+            Dim componentID As String = Order_Component_lst.SelectedItems(0).SubItems(0).Text
+            ' Customer IDs are read in the order of the names in customer_cmb, so a name's place
+            ' in the list is the place of its ID.
+            dbConnect("SELECT Customer_ID FROM Customer_Table ORDER BY Customer_ID ASC", "customer_IDs")
 
-            dbConnect("INSERT INTO Order_Table (Order_ID, Customer_ID, Deadline, Component_ID, Quantity, Finished, Comments) VALUES ('" & order_count & "','" & customer_cmb.SelectedIndex & "','" & deadline & "','" & componentID.Replace("'", "''") & "','" & quantity_txt.Text.Replace("'", "''") & "', '0%','None')", "order_table")
+            dbConnect("INSERT INTO Order_Table (Order_ID, Customer_ID, Deadline, Component_ID, Quantity, Finished, Comments) VALUES ('" & order_count & "','" & ds.Tables("customer_IDs").Rows(customer_cmb.FindStringExact(customer_cmb.Text)).Item(0) & "','" & deadline & "','" & componentID.Replace("'", "''") & "','" & quantity_txt.Text.Replace("'", "''") & "', '0%','None')", "order_table")
             con.Close()
 
             Me.Hide()

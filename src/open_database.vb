@@ -15,7 +15,7 @@ Module open_database
     ''' </summary>
     Public deadline_array(9999, 2)
     Public visual_message As Boolean = True
-    Public time_needed_sum As Integer = 0
+    Public time_needed_sum As Double = 0
     ''' <summary>
     ''' Column 0 holds the order ID, and column 1 the running total minus the days left.
     ''' </summary>
@@ -30,8 +30,12 @@ Module open_database
         da = New OleDbDataAdapter(sql, con)
         ' Each fill starts from no table of this title, so it holds only this query's rows and columns.
         If ds.Tables.Contains(title) Then ds.Tables.Remove(title)
-        da.Fill(ds, title)
-        con.Close()
+        ' A failed query still closes the connection, so the next call can open it.
+        Try
+            da.Fill(ds, title)
+        Finally
+            con.Close()
+        End Try
         Return ds
     End Function
 

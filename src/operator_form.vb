@@ -6,7 +6,7 @@ Public Class operator_form
         If machine_cmb.Text = "" Then
             MsgBox("Please select the machine.")
             Exit Sub
-        ElseIf Not Integer.TryParse(machine_cmb.Text, machineId) Then
+        ElseIf Not Integer.TryParse(machine_cmb.Text, machineId) OrElse Not machine_cmb.Items.Contains(machine_cmb.Text) Then 'a number that is not one of the listed machines is refused too
             MsgBox("Please select the machine.")
             Exit Sub
         Else 'IF the above is not true, the details of the selected machine will be loaded to the following labels: 
@@ -14,7 +14,7 @@ Public Class operator_form
             dbConnect("SELECT * FROM Machine_Table WHERE Machine_ID = " & machineId, "Particular_Machine_Details")
         End If
         ' SELECT * is read by position: Item(0) Machine_ID, Item(1) Order_ID, Item(2)
-        ' Number_To_Do. Rows(0) throws if no machine matches.
+        ' Number_To_Do. Only a listed machine reaches here, so Rows(0) is its row.
         order_lbl.Text = ds.Tables("Particular_Machine_Details").Rows(0).Item(1)
         number_to_make_lbl.Text = ds.Tables("Particular_Machine_Details").Rows(0).Item(2)
         'the inactive labels and textbox will now become active in a bid to gain the number of components the operator has created. 
@@ -55,22 +55,37 @@ Public Class operator_form
                 dbConnect("UPDATE Machine_Table SET Number_To_Do = " & counter & " WHERE Machine_ID = " & ds.Tables("Particular_Machine_Details").Rows(0).Item(0), "update_machine")
                 MsgBox("Done first")
             Else 'Or if more have been made than this machine had to make, execute the following
-                dbConnect("SELECT Number_To_Do FROM Machine_Table WHERE Order_ID = " & ds.Tables("Particular_Machine_Details").Rows(0).Item(1), "same_order_machines")
+                dbConnect("SELECT Number_To_Do, Machine_ID FROM Machine_Table WHERE Order_ID = " & ds.Tables("Particular_Machine_Details").Rows(0).Item(1), "same_order_machines")
                 recordCount = ds.Tables("same_order_machines").Rows.Count
                 xCounter = 0
                 Do Until xCounter = recordCount 'the following will loop until the counter has been checked through as many times as the no. of machines of the same order 
-                    counter -= ds.Tables("same_order_machines").Rows(xCounter).Item(0) 'the value in the specific machine will be subtracted from the 'total'
+                    counter += ds.Tables("same_order_machines").Rows(xCounter).Item(0) 'the value in the specific machine will be added to the 'total'
                     xCounter += 1
                 Loop
-                ' After the loop counter has lost every same-order machine's Number_To_Do; only
-                ' row 0's is added back. E.g. -10 with rows 40 and 15 gives -65, then -25, so the
-                ' warning shows.
-                counter = ds.Tables("same_order_machines").Rows(0).Item(0) + counter
+                ' After the loop counter has gained every same-order machine's Number_To_Do; this
+                ' machine's own is taken back out. E.g. -10 on this machine's 40 with another's 15
+                ' gives 45, then 5, so the other machines can absorb the surplus.
+                counter = counter - ds.Tables("Particular_Machine_Details").Rows(0).Item(2)
                 If counter < 0 Then
                     MsgBox("Contact your manager. Too many components have been made.")
                 Else
                     MsgBox("Details have been updated.")
                     dbConnect("UPDATE Machine_Table SET Number_To_Do = 0 WHERE Machine_ID = " & ds.Tables("Particular_Machine_Details").Rows(0).Item(0), "updated_machine_table")
+                    ' The surplus comes off the order's other machines in turn, none below 0.
+                    Dim surplus As Integer = number_made_txt.Text - ds.Tables("Particular_Machine_Details").Rows(0).Item(2)
+                    xCounter = 0
+                    Do Until xCounter = recordCount Or surplus <= 0
+                        If ds.Tables("same_order_machines").Rows(xCounter).Item(1) <> ds.Tables("Particular_Machine_Details").Rows(0).Item(0) Then
+                            Dim command As New OleDb.OleDbCommand("UPDATE Machine_Table SET Number_To_Do = ? WHERE Machine_ID = ?", con)
+                            command.Parameters.AddWithValue("Number_To_Do", Math.Max(ds.Tables("same_order_machines").Rows(xCounter).Item(0) - surplus, 0))
+                            command.Parameters.AddWithValue("Machine_ID", ds.Tables("same_order_machines").Rows(xCounter).Item(1))
+                            con.Open()
+                            command.ExecuteNonQuery()
+                            con.Close()
+                            surplus -= ds.Tables("same_order_machines").Rows(xCounter).Item(0)
+                        End If
+                        xCounter += 1
+                    Loop
                 End If
             End If
             ' Runs for every valid entry, whichever branch ran above.

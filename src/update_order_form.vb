@@ -82,7 +82,7 @@ Public Class update_order_form
     End Sub
 
     Private Sub set3_btn_Click(sender As Object, e As EventArgs) Handles set3_btn.Click
-        comment_btn.Visible = False
+        comment_btn.Visible = True
         comment_txt.Visible = False
         set3_btn.Visible = False
         Dim x As String

@@ -7,8 +7,9 @@ Module validation
             ' Cased letters differ between upper and lower case, so any such letter makes the two
             ' forms unequal; digits, signs and points do not.
             If type = "Number" And value.toupper <> value.tolower Then Return False 'Number but value contains letters
-            ' The text is compared as a number here, so "-5" fails and "5" passes.
-            If type = "Number" AndAlso value < 0 Then Return False 'negative number
+            ' The text is compared as a number here, so "-5" fails and "5" passes; text that is no
+            ' number, such as "1/2", fails before it is compared.
+            If type = "Number" AndAlso (Not IsNumeric(value) OrElse value < 0) Then Return False 'not a number, or negative
             If type = "String" Then 'composed only of letters; well it check to see if its NOT a letter
                 For i As Integer = 0 To Len(value) - 1
                     If Not Char.IsLetter(value.Chars(i)) Then Return False
@@ -19,7 +20,7 @@ Module validation
             If length <> Len(value) Then Return False 'proper length
             If value = "" Then Return False 'blank
             If type = "Number" And value.toupper <> value.tolower Then Return False 'Number but value contains letters
-            If type = "Number" AndAlso value < 0 Then Return False 'negative number
+            If type = "Number" AndAlso (Not IsNumeric(value) OrElse value < 0) Then Return False 'not a number, or negative
             If type = "String" Then 'composed only of letters; well it check to see if its NOT a letter
                 For i As Integer = 0 To Len(value) - 1
                     If Not Char.IsLetter(value.Chars(i)) Then Return False

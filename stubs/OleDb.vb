@@ -1,7 +1,7 @@
 ' Stand-in for the Jet OLE DB provider, which Mono does not implement and this machine cannot have.
-' OleDbConnection and OleDbDataAdapter carry only the members the program calls, and hand its SQL on
-' to the PostgreSQL database named after the Data Source file (first_database.mdb: first_database)
-' through Npgsql. Host, port and user come from PGHOST, PGPORT and PGUSER, else the server on this machine.
+' OleDbConnection, OleDbDataAdapter and OleDbCommand carry only the members the program calls, and
+' hand its SQL on to the PostgreSQL database named after the Data Source file (first_database.mdb:
+' first_database) through Npgsql. Host, port and user come from PGHOST, PGPORT and PGUSER, else the server on this machine.
 Namespace Global.System.Data.OleDb
     Public Class OleDbConnection
         Private ReadOnly settings As New Common.DbConnectionStringBuilder
@@ -41,5 +41,37 @@ Namespace Global.System.Data.OleDb
         Public Function Fill(dataSet As DataSet, srcTable As String) As Integer
             Return adapter.Fill(dataSet, srcTable)
         End Function
+    End Class
+
+    ' A statement with a ? for each value, and the values added in the same order, as OLE DB takes them.
+    Public Class OleDbCommand
+        Private ReadOnly sql As String
+        Private ReadOnly con As OleDbConnection
+        Public ReadOnly Property Parameters As New OleDbParameterCollection
+
+        Public Sub New(sql As String, con As OleDbConnection)
+            Me.sql = sql
+            Me.con = con
+        End Sub
+
+        ' PostgreSQL takes named values, so the n-th ? becomes @pn.
+        Public Function ExecuteNonQuery() As Integer
+            Dim parts = sql.Split("?"c)
+            Using command As New Npgsql.NpgsqlCommand(parts(0), con.connection)
+                For n = 1 To parts.Length - 1
+                    command.CommandText &= "@p" & n & parts(n)
+                    command.Parameters.AddWithValue("p" & n, Parameters.values(n - 1))
+                Next
+                Return command.ExecuteNonQuery()
+            End Using
+        End Function
+    End Class
+
+    Public Class OleDbParameterCollection
+        Friend ReadOnly values As New ArrayList
+
+        Public Sub AddWithValue(parameterName As String, value As Object)
+            values.Add(value)
+        End Sub
     End Class
 End Namespace

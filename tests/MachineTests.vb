@@ -91,8 +91,9 @@ Public Class MachineTests
             program.Forms.machine_window.Auto_organise.PerformClick()
             program.Forms.auto_organise_form.both_btn.PerformClick()
             program.Forms.auto_organise_form.back_btn.PerformClick()
-            ' Check for both goes on to reallocate the overdue order 1, in shares of 1280, onto machine 5.
-            Assert.Equal({"1|1|1280", "2|2|150", "3|1|1280", "4|3|100", "5|1|1280", "6|0|0", "7|0|0", "8|0|0", "9|0|0", "10|0|0"}, MachineRows())
+            ' Check for both goes on to reallocate the overdue order 1, in shares of 1280, onto machine 5,
+            ' and the 1160 left over onto machine 6.
+            Assert.Equal({"1|1|1280", "2|2|150", "3|1|1280", "4|3|100", "5|1|1280", "6|1|1160", "7|0|0", "8|0|0", "9|0|0", "10|0|0"}, MachineRows())
             Assert.Equal({"There are no orders waiting for a machine.", "There are no orders waiting for a machine."}, program.Messages)
         End Using
     End Sub
@@ -108,11 +109,43 @@ Public Class MachineTests
             form.reuse_unused_machine.PerformClick()
             form.resort_for_overdue_orders.PerformClick()
             form.back_btn.PerformClick()
-            ' Unused machines take order 3, the first one on no machine; then the overdue order 1 takes a
-            ' share of 2 working days at 16 hours and 90 s a piece on each candidate until its 5000 are given.
-            Assert.Equal({"1|1|1280", "2|2|150", "3|1|1280", "4|1|1280", "5|3|100", "6|3|100", "7|3|100", "8|3|100", "9|3|100", "10|3|100"}, MachineRows())
-            Assert.Equal("Machine 5 Order 3", Captions(program.Forms.machine_window)(4))
-            Assert.Equal({"There are no unused machines."}, program.Messages)
+            ' Machine 4 takes order 3, the only one on no machine, and keeps it; then the overdue order 1
+            ' takes a share of 2 working days at 16 hours and 90 s a piece on each candidate until its
+            ' 5000 are given.
+            Assert.Equal({"1|1|1280", "2|2|150", "3|1|1280", "4|3|100", "5|1|1280", "6|1|1160", "7|0|0", "8|0|0", "9|0|0", "10|0|0"}, MachineRows())
+            Assert.Equal("Machine 4 Order 3", Captions(program.Forms.machine_window)(3))
+            Assert.Equal({"There are no orders waiting for a machine.", "There are no orders waiting for a machine."}, program.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Late_orders_are_shared_without_negative_counts_or_a_machine_twice()
+        Using program As New Program(DialogResult.Yes)
+            program.LogIn("manager", "manager")
+            ' Order 1 is cancelled and its ID goes to 1000 washers due tomorrow, so machines 1 and 3,
+            ' still on order 1, are on the late order.
+            program.Pick(program.Forms.main_window.order_table, 0)
+            program.Forms.main_window.cancel_order_btn.PerformClick()
+            program.Forms.main_window.new_order_btn.PerformClick()
+            Dim order = program.Forms.new_order_add_form
+            order.customer_cmb.SelectedIndex = 0
+            program.Pick(order.Order_Component_lst, 3)
+            order.deadline_picker.Value = Date.Today.AddDays(1)
+            order.quantity_txt.Text = "1000"
+            order.submit_btn.PerformClick()
+            ' Machine 2 has none left of order 2, which has days to spare, so it is a candidate both ways.
+            program.Forms.main_window.organise_machines_btn.PerformClick()
+            program.Forms.machine_window.Machine2.PerformClick()
+            program.Forms.machine_order_set_form.change_machine_order_btn.PerformClick()
+            program.Pick(program.Forms.machine_order_set_form.machine_order_change_lstview, 1)
+            program.Forms.machine_order_set_form.produce_box.Text = "0"
+            program.Forms.machine_order_set_form.change_btn.PerformClick()
+            program.Forms.machine_window.Auto_organise.PerformClick()
+            program.Forms.auto_organise_form.resort_for_overdue_orders.PerformClick()
+            program.Forms.auto_organise_form.back_btn.PerformClick()
+            ' One working day still gives a share, 57600 s / 30 s = 1920, and machine 1 takes the 1000
+            ' that is less.
+            Assert.Equal({"1|1|1000", "2|2|0", "3|1|0", "4|0|0", "5|0|0", "6|0|0", "7|0|0", "8|0|0", "9|0|0", "10|0|0"}, MachineRows())
         End Using
     End Sub
 
@@ -132,9 +165,11 @@ Public Class MachineTests
 
     <Fact>
     Public Sub Operator_entries_lower_the_machine_and_raise_the_order()
-        Using program As New Program(DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.No, DialogResult.Yes)
+        Using program As New Program(DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.No, DialogResult.Yes)
             program.LogIn("operator", "operator")
             Dim form = program.Forms.operator_form
+            form.load_machine_data_btn.PerformClick()
+            form.machine_cmb.Text = "11"
             form.load_machine_data_btn.PerformClick()
             form.machine_cmb.Text = "1"
             form.load_machine_data_btn.PerformClick()
@@ -158,14 +193,14 @@ Public Class MachineTests
             Assert.False(form.Visible)
             program.LogIn("manager", "manager")
             Assert.EndsWith("|6000|True|1800|30%|None", program.Rows(program.Forms.main_window.order_table)(0))
-            Assert.Equal({"Please select the machine.", "You must enter the number that has been produced.", "Letters are not numbers. The quantity must be expressed numerically.",
+            Assert.Equal({"Please select the machine.", "Please select the machine.", "You must enter the number that has been produced.", "Letters are not numbers. The quantity must be expressed numerically.",
                           "Done first", "Done first", "Are you sure you want to log out?", "Are you sure you want to log out?"}, program.Messages)
         End Using
     End Sub
 
     <Fact>
     Public Sub Operator_over_production_warns_and_keeps_the_percentage()
-        Using program As New Program(DialogResult.OK, DialogResult.Yes)
+        Using program As New Program(DialogResult.OK, DialogResult.OK, DialogResult.Yes)
             program.LogIn("operator", "operator")
             program.Forms.operator_form.machine_cmb.Text = "2"
             program.Forms.operator_form.load_machine_data_btn.PerformClick()
@@ -173,9 +208,19 @@ Public Class MachineTests
             program.Forms.operator_form.submit_btn.PerformClick()
             program.Forms.operator_form.load_machine_data_btn.PerformClick()
             Assert.Equal("150", program.Forms.operator_form.number_to_make_lbl.Text)
+            ' 100 more than machine 1's 2500 are accepted, as machine 3 has 2500 of the same order left,
+            ' and come off machine 3.
+            program.Forms.operator_form.machine_cmb.Text = "1"
+            program.Forms.operator_form.load_machine_data_btn.PerformClick()
+            program.Forms.operator_form.number_made_txt.Text = "2600"
+            program.Forms.operator_form.submit_btn.PerformClick()
+            program.Forms.operator_form.machine_cmb.Text = "3"
+            program.Forms.operator_form.load_machine_data_btn.PerformClick()
+            Assert.Equal("2400", program.Forms.operator_form.number_to_make_lbl.Text)
             program.Forms.operator_form.log_out_btn.PerformClick()
             program.LogIn("manager", "manager")
-            Assert.Equal({"Contact your manager. Too many components have been made.", "Are you sure you want to log out?"}, program.Messages)
+            Assert.Equal({"Contact your manager. Too many components have been made.", "Details have been updated.", "Are you sure you want to log out?"}, program.Messages)
+            Assert.EndsWith("|6000|True|3600|60%|None", program.Rows(program.Forms.main_window.order_table)(0))
             Assert.EndsWith("|200|True|250|25%|Rush if possible", program.Rows(program.Forms.main_window.order_table)(1))
         End Using
     End Sub

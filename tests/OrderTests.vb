@@ -30,7 +30,11 @@ Public Class OrderTests
             form.submit_btn.PerformClick()
             form.quantity_txt.Text = "ten"
             form.submit_btn.PerformClick()
+            form.quantity_txt.Text = "1/2"
+            form.submit_btn.PerformClick()
             form.quantity_txt.Text = "10"
+            form.submit_btn.PerformClick()
+            form.customer_cmb.Text = "Nobody"
             form.submit_btn.PerformClick()
             form.customer_cmb.SelectedIndex = 0
             form.deadline_picker.Value = Date.Today
@@ -38,8 +42,8 @@ Public Class OrderTests
             form.deadline_picker.Value = Date.Today.AddDays(3)
             form.submit_btn.PerformClick()
             form.back_btn.PerformClick()
-            Assert.Equal({"False", "You must enter a quantity", "False", "You must enter a quantity", "True", "You must select a customer",
-                          "True", "Invalid deadline", "True", "You must select a component"}, program.Messages)
+            Assert.Equal({"False", "You must enter a quantity", "False", "You must enter a quantity", "False", "You must enter a quantity", "True", "You must select a customer",
+                          "True", "You must select a customer", "True", "Invalid deadline", "True", "You must select a component"}, program.Messages)
             Assert.True(program.Forms.main_window.Visible)
             Assert.Equal(4, program.Forms.main_window.order_table.Items.Count)
         End Using
@@ -48,6 +52,9 @@ Public Class OrderTests
     <Fact>
     Public Sub New_customers_and_components_can_be_picked_in_the_same_order_form()
         Using program As New Program()
+            ' Customer 1 and its orders were deleted, so the customer IDs are 0 and 2.
+            dbConnect("DELETE FROM Order_Table WHERE Customer_ID = 1", "deleted")
+            dbConnect("DELETE FROM Customer_Table WHERE Customer_ID = 1", "deleted")
             program.LogIn("manager", "manager")
             program.Forms.main_window.new_order_btn.PerformClick()
             Dim form = program.Forms.new_order_add_form
@@ -65,15 +72,15 @@ Public Class OrderTests
                 program.Forms.new_component_add_form.component_time.Text = "60"
                 program.Forms.new_component_add_form.component_submit_btn.PerformClick()
             Next
-            Assert.Equal({"Harlow Precision Ltd", "Fenwick Marine", "Birch Agricultural", "Ashby Tools", "Cole Pumps"}, form.customer_cmb.Items.Cast(Of String))
+            Assert.Equal({"Harlow Precision Ltd", "Birch Agricultural", "Ashby Tools", "Cole Pumps"}, form.customer_cmb.Items.Cast(Of String))
             Assert.Equal(6, form.Order_Component_lst.Items.Count)
 
-            form.customer_cmb.SelectedIndex = 4
+            form.customer_cmb.Text = "Cole Pumps"
             program.Pick(form.Order_Component_lst, form.Order_Component_lst.Items.Cast(Of ListViewItem).First(Function(item) item.Text = "ISO4762-M5X20-A4").Index)
             form.deadline_picker.Value = Date.Today.AddDays(9)
             form.quantity_txt.Text = "25"
             form.submit_btn.PerformClick()
-            Assert.StartsWith("5|Cole Pumps|" & CStr(Date.Today.AddDays(9)) & "|ISO4762-M5X20-A4|ISO4762-M5X20-A4|25|", program.Rows(program.Forms.main_window.order_table)(4))
+            Assert.StartsWith("2|Cole Pumps|" & CStr(Date.Today.AddDays(9)) & "|ISO4762-M5X20-A4|ISO4762-M5X20-A4|25|", program.Rows(program.Forms.main_window.order_table)(1))
         End Using
     End Sub
 
@@ -82,17 +89,27 @@ Public Class OrderTests
         Using program As New Program()
             program.LogIn("manager", "manager")
             program.Forms.main_window.new_order_btn.PerformClick()
-            program.Forms.new_order_add_form.customer_cmb.SelectedIndex = 1
+            ' Each form stays open after its message, and saves once what is missing is filled in.
             program.Forms.new_order_add_form.Add_New_Customer_btn.PerformClick()
-            program.Forms.new_customer_add_form.customer_name.Text = "Dale Forge"
-            program.Forms.new_customer_add_form.add_customer_btn.PerformClick()
+            Dim customer = program.Forms.new_customer_add_form
+            customer.customer_name.Text = "Dale Forge"
+            customer.add_customer_btn.PerformClick()
+            Assert.True(customer.Visible)
+            customer.customer_address.Text = "3 Forge Row"
+            customer.customer_phone.Text = "01234 555111"
+            customer.add_customer_btn.PerformClick()
             program.Forms.new_order_add_form.Add_New_Component_btn.PerformClick()
-            program.Forms.new_component_add_form.component_ID.Text = "ISO4762-M5X16"
-            program.Forms.new_component_add_form.component_submit_btn.PerformClick()
+            Dim component = program.Forms.new_component_add_form
+            component.component_ID.Text = "ISO4762-M5X16"
+            component.component_submit_btn.PerformClick()
+            Assert.True(component.Visible)
+            component.component_ID.Text = "ISO4762-M5X16-A4"
+            component.component_cost.Text = "0.2"
+            component.component_time.Text = "60"
+            component.component_submit_btn.PerformClick()
             Assert.Equal({"You must enter an address for the customer", "The ISO identifier for the component must be 16 characters long"}, program.Messages)
-            Assert.Equal(3, program.Forms.new_order_add_form.customer_cmb.Items.Count)
-            Assert.Equal("Select a customer", program.Forms.new_order_add_form.customer_cmb.Text)
-            Assert.Equal(4, program.Forms.new_order_add_form.Order_Component_lst.Items.Count)
+            Assert.Equal("Dale Forge", program.Forms.new_order_add_form.customer_cmb.Items(3))
+            Assert.Equal(5, program.Forms.new_order_add_form.Order_Component_lst.Items.Count)
         End Using
     End Sub
 
@@ -154,7 +171,17 @@ Public Class OrderTests
             program.Pick(window.order_table, 0)
             window.cancel_order_btn.PerformClick()
             window.check_order_progress.PerformClick()
-            Assert.Equal({"The following order(s) are behind schedule:" & vbCrLf & "1", "Are you sure you want to cancel this order?", "All orders are on track."}, program.Messages)
+            ' A new order 1 due in 8 days, 5 working days less 3, needs 12792 bolts of 90 s, plus 5 hours, over
+            ' 16 hours a day: 20.3 days, which is just more than 2 days × 10, so it is behind.
+            window.new_order_btn.PerformClick()
+            program.Forms.new_order_add_form.customer_cmb.SelectedIndex = 0
+            program.Pick(program.Forms.new_order_add_form.Order_Component_lst, 0)
+            program.Forms.new_order_add_form.deadline_picker.Value = Date.Today.AddDays(8)
+            program.Forms.new_order_add_form.quantity_txt.Text = "12792"
+            program.Forms.new_order_add_form.submit_btn.PerformClick()
+            program.Forms.main_window.check_order_progress.PerformClick()
+            Assert.Equal({"The following order(s) are behind schedule:" & vbCrLf & "1", "Are you sure you want to cancel this order?", "All orders are on track.", "True",
+                          "The following order(s) are behind schedule:" & vbCrLf & "1"}, program.Messages)
         End Using
     End Sub
 
