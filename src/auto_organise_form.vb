@@ -77,13 +77,13 @@ Public Class auto_organise_form
         For i As Integer = 0 To overdue_orders_counter - 1
             ' The machine rows are read again, so that machines given an order since the machine
             ' window opened, or for an earlier overdue order, count as they are now.
-            update_k_screw_this_im_mad_array()
+            update_machine_workload_array()
             Dim array_to_update(0 To 4) As Object
             Dim acceptable_machines(0 To 9) As Object
             Dim acceptable_machines_counter As Integer = 0
             For j As Integer = 0 To 9
                 ' Candidate machines are the ones already on this order or with column 2 at 0.
-                If k_screw_this_im_mad_array(j, 1) = overdue_orders(i, 0) Or k_screw_this_im_mad_array(j, 2) = 0 Then
+                If machine_workload_array(j, 1) = overdue_orders(i, 0) Or machine_workload_array(j, 2) = 0 Then
                     acceptable_machines(acceptable_machines_counter) = j
                     acceptable_machines_counter += 1
                 End If
@@ -94,7 +94,7 @@ Public Class auto_organise_form
                 ' also added as candidates, unless they are candidates already.
                 If Int(deadline_array(p, 1)) - Int(deadline_array(p, 2)) > 10 Then
                     For s As Integer = 0 To 9
-                        If k_screw_this_im_mad_array(s, 1) = deadline_array(p, 0) And Array.IndexOf(acceptable_machines, s) = -1 Then
+                        If machine_workload_array(s, 1) = deadline_array(p, 0) And Array.IndexOf(acceptable_machines, s) = -1 Then
                             acceptable_machines(acceptable_machines_counter) = s
                             acceptable_machines_counter += 1
                         End If
@@ -126,19 +126,19 @@ Public Class auto_organise_form
             For j As Integer = 0 To acceptable_machines_counter - 1
                 If array_to_update(3) < array_to_update(4) Then array_to_update(4) = array_to_update(3)
                 If array_to_update(3) = 0 Then
-                    If k_screw_this_im_mad_array(acceptable_machines(j), 1) = array_to_update(0) Then
-                        dbConnect("UPDATE Machine_Table SET Number_To_Do = 0 WHERE Machine_ID = " & k_screw_this_im_mad_array(acceptable_machines(j), 0), "whatever")
+                    If machine_workload_array(acceptable_machines(j), 1) = array_to_update(0) Then
+                        dbConnect("UPDATE Machine_Table SET Number_To_Do = 0 WHERE Machine_ID = " & machine_workload_array(acceptable_machines(j), 0), "whatever")
                     End If
 
-                ElseIf k_screw_this_im_mad_array(acceptable_machines(j), 2) > array_to_update(4) Then
-                    dbConnect("UPDATE Machine_Table SET Order_ID = " & array_to_update(0) & ", Number_To_Do = " & array_to_update(4) & " WHERE Machine_ID = " & k_screw_this_im_mad_array(acceptable_machines(j), 0), "whatever")
+                ElseIf machine_workload_array(acceptable_machines(j), 2) > array_to_update(4) Then
+                    dbConnect("UPDATE Machine_Table SET Order_ID = " & array_to_update(0) & ", Number_To_Do = " & array_to_update(4) & " WHERE Machine_ID = " & machine_workload_array(acceptable_machines(j), 0), "whatever")
                     array_to_update(3) -= array_to_update(4)
-                ElseIf k_screw_this_im_mad_array(acceptable_machines(j), 2) <= array_to_update(4) Then
+                ElseIf machine_workload_array(acceptable_machines(j), 2) <= array_to_update(4) Then
                     If array_to_update(3) >= array_to_update(4) Then
-                        dbConnect("UPDATE Machine_Table SET Order_ID = " & array_to_update(0) & ", Number_To_Do = " & array_to_update(4) & " WHERE Machine_ID = " & k_screw_this_im_mad_array(acceptable_machines(j), 0), "whatever")
+                        dbConnect("UPDATE Machine_Table SET Order_ID = " & array_to_update(0) & ", Number_To_Do = " & array_to_update(4) & " WHERE Machine_ID = " & machine_workload_array(acceptable_machines(j), 0), "whatever")
                         array_to_update(3) -= array_to_update(4)
-                    ElseIf k_screw_this_im_mad_array(acceptable_machines(j), 1) = array_to_update(0) Then
-                        dbConnect("UPDATE Machine_Table SET Number_To_Do = " & array_to_update(3) & " WHERE Machine_ID = " & k_screw_this_im_mad_array(acceptable_machines(j), 0), "whatever")
+                    ElseIf machine_workload_array(acceptable_machines(j), 1) = array_to_update(0) Then
+                        dbConnect("UPDATE Machine_Table SET Number_To_Do = " & array_to_update(3) & " WHERE Machine_ID = " & machine_workload_array(acceptable_machines(j), 0), "whatever")
                         array_to_update(3) = 0
                     End If
                 End If

@@ -21,7 +21,7 @@ Module open_database
     ''' </summary>
     Public overdue_orders(999, 1)
     Public overdue_orders_counter As Integer = 0
-    Public k_screw_this_im_mad_array(9, 4)
+    Public machine_workload_array(9, 4)
 
 
     Public Function dbConnect(ByVal sql, ByVal title)
@@ -186,7 +186,7 @@ Module open_database
 
             End If
         End If
-        update_k_screw_this_im_mad_array()
+        update_machine_workload_array()
         Return deadline_array
 
 
@@ -197,7 +197,7 @@ Module open_database
     ''' 3 and 4 from a matching order. Order_Time_Due_Table must already be loaded, and
     ''' Machine_Table needs at least ten rows.
     ''' </summary>
-    Public Function update_k_screw_this_im_mad_array()
+    Public Function update_machine_workload_array()
         'This function will also be called from the form1 module and will be called once when the dropdown comboboxes load in. 
         'NOTE: All equipment is currently assumed to be working, but project can be adapted to reflect machine status.
 
@@ -208,13 +208,13 @@ Module open_database
 
         Do
             'add values from 1..10 in first column of array-> machine_ID from table machines. machine no. = Machine_ID
-            k_screw_this_im_mad_array(machine_x - 1, 0) = machine_x
+            machine_workload_array(machine_x - 1, 0) = machine_x
             machine_x = machine_x + 1
         Loop Until machine_x > 10
 
-        'Logic -> Machine_ID column from Machine_Table in equals to the Machine_ID in Order_Time_Due_Table. Both values EQUAL. -> pos k_screw_this_im_mad_array(count, 1). Count the number of rows in the order_time_due_table.
-        'WORKS OUT AMOUNT OF CYCLES, times 60 times 60, divide by screen time = TIME SPENT ON SAME MACHINE. -> POS k_screw_this_im_mad_array(count, 2)
-        'Date applicable to a particular order = PLAN = DATE SAME AS FOR MACHINE. -> POS k_screw_this_im_mad_array(count, 3)
+        'Logic -> Machine_ID column from Machine_Table in equals to the Machine_ID in Order_Time_Due_Table. Both values EQUAL. -> pos machine_workload_array(count, 1). Count the number of rows in the order_time_due_table.
+        'WORKS OUT AMOUNT OF CYCLES, times 60 times 60, divide by screen time = TIME SPENT ON SAME MACHINE. -> POS machine_workload_array(count, 2)
+        'Date applicable to a particular order = PLAN = DATE SAME AS FOR MACHINE. -> POS machine_workload_array(count, 3)
 
 
         dbConnect("SELECT * FROM Machine_Table", "machines")
@@ -223,8 +223,8 @@ Module open_database
         Dim order_time_due_table_counter As Integer
 
         Do
-            k_screw_this_im_mad_array(machine_counter, 1) = ds.Tables("machines").Rows(machine_counter)(1)
-            k_screw_this_im_mad_array(machine_counter, 2) = ds.Tables("machines").Rows(machine_counter)(2)
+            machine_workload_array(machine_counter, 1) = ds.Tables("machines").Rows(machine_counter)(1)
+            machine_workload_array(machine_counter, 2) = ds.Tables("machines").Rows(machine_counter)(2)
             'Nested for-loop for handling multiple orders on the same machine.
 
             For order_time_due_table_counter = 0 To ds.Tables("Order_Time_Due_Table").Rows.Count - 1
@@ -232,8 +232,8 @@ Module open_database
                 If ds.Tables("machines").Rows(machine_counter)(1) = ds.Tables("Order_Time_Due_Table").Rows(order_time_due_table_counter)(0) Then
                     ' A later matching order overwrites an earlier one, so only the last match per
                     ' machine is kept.
-                    k_screw_this_im_mad_array(machine_counter, 3) = ((ds.Tables("Order_Time_Due_Table").Rows(order_time_due_table_counter)(2)) * (ds.Tables("machines").Rows(machine_counter)(2))) / 60 / 60
-                    k_screw_this_im_mad_array(machine_counter, 4) = ds.Tables("Order_Time_Due_Table").Rows(order_time_due_table_counter)(1)
+                    machine_workload_array(machine_counter, 3) = ((ds.Tables("Order_Time_Due_Table").Rows(order_time_due_table_counter)(2)) * (ds.Tables("machines").Rows(machine_counter)(2))) / 60 / 60
+                    machine_workload_array(machine_counter, 4) = ds.Tables("Order_Time_Due_Table").Rows(order_time_due_table_counter)(1)
                 End If
             Next
             machine_counter = machine_counter + 1
