@@ -59,7 +59,6 @@ Public Class new_order_add_form
             Debug.Print(deadline_picker.Value)
             Dim deadline As String = ""
             deadline = Format(deadline_picker.Value, "dd/MM/yyyy")
-            Dim index As Integer = Order_Component_lst.SelectedItems(0).Index
             Dim componentID As String = Order_Component_lst.SelectedItems(0).SubItems(0).Text
             ' Customer IDs are read in the order of the names in customer_cmb, so a name's place
             ' in the list is the place of its ID.

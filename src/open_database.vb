@@ -86,7 +86,6 @@ Module open_database
         'Do-loop to add the deadline DATE values to the time_sort_array array
         Do Until xCounter = recordCount
             time_sort_array(xCounter) = ds.Tables("Order_Time_Due_Table").Rows(xCounter)(1)
-            Dim current_deadline As Date = time_sort_array(xCounter)
             xCounter = xCounter + 1
         Loop
 
@@ -218,7 +217,6 @@ Module open_database
 
 
         dbConnect("SELECT * FROM Machine_Table", "machines")
-        Dim result As String = ""
         Dim machine_counter As Integer = 0
         Dim order_time_due_table_counter As Integer
 
