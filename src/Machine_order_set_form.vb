@@ -6,7 +6,7 @@ Public Class machine_order_set_form
         produce_box.Visible = True
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles back_btn.Click
+    Private Sub back_btn_Click(sender As Object, e As EventArgs) Handles back_btn.Click
         machine_window.machine_window_Load(New Object, New EventArgs)
         Me.Hide()
     End Sub

@@ -100,13 +100,13 @@ Public Class main_window
     End Sub
 
     'this guides the user to the functionality of organising the machines in the database
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles organise_machines_btn.Click
+    Private Sub organise_machines_btn_Click(sender As Object, e As EventArgs) Handles organise_machines_btn.Click
         machine_window.Show()
         refresh_machines = True
     End Sub
 
     'this guides the user to a new order creation form to add a new order
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles new_order_btn.Click
+    Private Sub new_order_btn_Click(sender As Object, e As EventArgs) Handles new_order_btn.Click
 
         new_order_add_form.Show()
         Me.Close()

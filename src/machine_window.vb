@@ -1,13 +1,13 @@
 Imports System.Windows.Forms.Screen
 
 Public Class machine_window
-    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles machine_back_button.Click
+    Private Sub machine_back_button_Click(sender As Object, e As EventArgs) Handles machine_back_button.Click
         ' Hide keeps this instance, so showing it again does not rerun Load or refresh the machine
         ' list.
         Me.Hide()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Machine1.Click
+    Private Sub Machine1_Click(sender As Object, e As EventArgs) Handles Machine1.Click
         machine_order_change_form_load(0)
     End Sub
 
@@ -98,7 +98,7 @@ Public Class machine_window
         machine_order_change_form_load(9)
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Auto_organise.Click
+    Private Sub Auto_organise_Click(sender As Object, e As EventArgs) Handles Auto_organise.Click
         ' The flag is False only for this call and is set back to True before the scheduling form
         ' opens.
         visual_message = False

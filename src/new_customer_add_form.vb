@@ -1,5 +1,5 @@
 Public Class new_customer_add_form
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles add_customer_btn.Click
+    Private Sub add_customer_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles add_customer_btn.Click
         Dim SQL As String
 
         ' Checks run in order, and only the first missing required field is reported.

@@ -44,7 +44,7 @@ Public Class new_order_add_form
         new_component_add_form.Show() ' Runs the new_component_add_form.vb form (Used to add a new type of hardware into the system)
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles submit_btn.Click
+    Private Sub submit_btn_Click(sender As Object, e As EventArgs) Handles submit_btn.Click
         MsgBox(validates(quantity_txt.Text, "Number", -1))
 
         If Not validates(quantity_txt.Text, "Number", -1) Then ' If the quantity entered is invalid, run the code below

@@ -14,7 +14,7 @@ Public Class update_order_form
         update_order_lstview.Items(0).SubItems.Add(ds.Tables("Order_Table").Rows(x_pos).Item(9))
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles change_deadline_btn.Click
+    Private Sub change_deadline_btn_Click(sender As Object, e As EventArgs) Handles change_deadline_btn.Click
         x = update_order_lstview.Items(0).SubItems(0).Text
         dbConnect("SELECT deadline FROM Order_Table WHERE Order_ID = " & x, "current_deadline")
         con.Close()
@@ -33,12 +33,12 @@ Public Class update_order_form
 
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles back_btn.Click
+    Private Sub back_btn_Click(sender As Object, e As EventArgs) Handles back_btn.Click
         main_window.main_window_Load(New Object, New EventArgs())
         Me.Close()
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles change_test_result_btn.Click
+    Private Sub change_test_result_btn_Click(sender As Object, e As EventArgs) Handles change_test_result_btn.Click
         order_test_label.Visible = True
         order_test_result.Visible = True
         new_state_cmb.Visible = True
